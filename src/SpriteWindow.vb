@@ -399,18 +399,11 @@ Public Class SpriteWindow
     Private Sub SaveAs_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveAs.FileOk
         Dim i As Integer
         Dim someVariableName(8) As String
-        ' Each row line is 13 characters, ".db %" plus eight digits. The starts step by 14, so
-        ' these offsets expect exactly one character between lines in binarytextbox.Text. Row 8
-        ' starts at 7 * 14 + 1 = 99.
-        someVariableName(1) = Mid(binarytextbox.Text, 1, 13)
-        someVariableName(2) = Mid(binarytextbox.Text, 15, 13)
-        someVariableName(3) = Mid(binarytextbox.Text, 29, 13)
-        someVariableName(4) = Mid(binarytextbox.Text, 43, 13)
-        someVariableName(5) = Mid(binarytextbox.Text, 57, 13)
-        someVariableName(6) = Mid(binarytextbox.Text, 71, 13)
-        someVariableName(7) = Mid(binarytextbox.Text, 85, 13)
-        ' No length is given for the last row, so it also picks up the trailing ", 0".
-        someVariableName(8) = Mid(binarytextbox.Text, 99)
+        ' One row a line, as the box shows it, whatever line break the box keeps. The last row
+        ' keeps its trailing ", 0".
+        For i = 1 To 8
+            someVariableName(i) = binarytextbox.Lines(i - 1)
+        Next
         Dim objwriter As StreamWriter
         ' StreamWriter replaces any existing file at that path. The saved flags are set only if
         ' every line is written.
