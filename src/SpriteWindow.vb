@@ -160,6 +160,9 @@ Public Class SpriteWindow
         pic0608.BackColor = Color.Black
         pic0708.BackColor = Color.Black
         pic0808.BackColor = Color.Black
+        ' Marks the binary stale and the sprite unsaved.
+        binarygenerated = False
+        saved = False
     End Sub
 
     ''' <summary>
