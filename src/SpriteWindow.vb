@@ -126,8 +126,9 @@ Public Class SpriteWindow
         pic0806.BackColor = color
         pic0807.BackColor = color
         pic0808.BackColor = color
-        ' Marks the binary stale. The saved flag is left as it is.
+        ' Marks the binary stale and the sprite unsaved.
         binarygenerated = False
+        saved = False
     End Sub
 
     Private Sub setborder()
@@ -466,7 +467,7 @@ Public Class SpriteWindow
     End Sub
 
     Private Sub SpriteWindow_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Prompts only until the first successful save.
+        ' Before the first successful save, prompts on every close.
         If oncesaved = False Then
             Select Case MsgBox("Sprite " + SpriteName + " is not saved. Save now?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical)
                 Case MsgBoxResult.Yes
@@ -481,9 +482,8 @@ Public Class SpriteWindow
                 Case MsgBoxResult.Abort
                 Case MsgBoxResult.Ignore
             End Select
-        Else
-            ' Once a save has succeeded, this prompt appears on every close, whatever the value of
-            ' saved.
+        ElseIf saved = False Then
+            ' Once a save has succeeded, this prompt appears only when the sprite changed since.
             Select Case MsgBox("Changes were made. Save?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical)
                 Case MsgBoxResult.Yes
                     btnsave.PerformClick()
