@@ -96,12 +96,11 @@ Public Class SpriteWindowTests
     ''' <summary>
     ''' Saves as Save As does: the binary is generated, then the dialog's OK runs its FileOk handler.
     ''' </summary>
-    Private Function SaveTo(file As String) As String
+    Private Sub SaveTo(file As String)
         Press("btnbinary")
         CType(Member("SaveAs"), SaveFileDialog).FileName = file
         GetType(SpriteWindow).GetMethod("SaveAs_FileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Window, {Nothing, New ComponentModel.CancelEventArgs()})
-        Return file
-    End Function
+    End Sub
 
     Private Shared ReadOnly ShipRows As String() = {".db %10000001", ".db %01000000", ".db %00000000", ".db %00000000", ".db %00000000", ".db %00000000", ".db %00000000", ".db %00010000, 0"}
 
@@ -191,13 +190,6 @@ Public Class SpriteWindowTests
         Press("btnsave")
         Assert.Equal({"Save As"}, Asked)
         Assert.Equal(ShipRows, System.IO.File.ReadAllLines(file))
-    End Sub
-
-    <Fact>
-    Public Sub SaveWritesTheRowsAsTheBoxShowsThem()
-        Open("Ship")
-        DrawShip()
-        Assert.Equal(ShipRows, System.IO.File.ReadAllLines(SaveTo(Path.Combine(Folder, "Ship.z80"))))
     End Sub
 
     <Fact>
