@@ -955,8 +955,8 @@ Partial Class SpriteWindow
         '
         Me.SaveAs.DefaultExt = "z80"
         Me.SaveAs.FileName = "doc1"
-        Me.SaveAs.Filter = "z80 Instruction Code | *.z80 | Assembly | *.asm | Text File | *.txt | All Files " & _
-            "| *.*"
+        Me.SaveAs.Filter = "z80 Instruction Code|*.z80|Assembly|*.asm|Text File|*.txt|All Files" & _
+            "|*.*"
         Me.SaveAs.Title = "Save As"
         '
         'SpriteWindow
