@@ -444,15 +444,19 @@ Public Class SpriteWindow
         Dim g As Graphics
         g = Label1.CreateGraphics()
         g.Clear(Color.White)
+        Dim pen As New Pen(Color.Black, 3)
         Dim x, y As Integer
         For x = 1 To 8
             For y = 1 To 8
                 If intbinary(x, y) = 1 Then
-                    ' Uses the column as x and the row as y, 1 to 8, with a 3-pixel pen.
-                    g.DrawRectangle(New Pen(New SolidBrush(Color.Black), 3), New Rectangle(x, y, 1, 1))
+                    ' Uses the column as x and the row as y, each cell 4 pixels square in the
+                    ' 32-pixel label: a 3-pixel pen around a 1-pixel square.
+                    g.DrawRectangle(pen, New Rectangle((x - 1) * 4 + 1, (y - 1) * 4 + 1, 1, 1))
                 End If
             Next
         Next
+        pen.Dispose()
+        g.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -196,6 +196,7 @@ Public Class SpriteWindowTests
     Public Sub PreviewDrawsTheBlackCellsInTheWhiteSquare()
         Open("Ship")
         ClickCell(1, 1)
+        ClickCell(3, 3)
         Press("Button1")
         Application.DoEvents()
         Dim square = Find("Label1")
@@ -203,7 +204,10 @@ Public Class SpriteWindowTests
         Using g = Graphics.FromImage(shot)
             g.CopyFromScreen(square.PointToScreen(Point.Empty), Point.Empty, shot.Size)
         End Using
+        ' Each cell is 4 pixels square; the white cell between the two black ones stays white.
         Assert.Equal(Color.Black.ToArgb(), shot.GetPixel(1, 1).ToArgb())
+        Assert.Equal(Color.White.ToArgb(), shot.GetPixel(5, 5).ToArgb())
+        Assert.Equal(Color.Black.ToArgb(), shot.GetPixel(9, 9).ToArgb())
         Assert.Equal(Color.White.ToArgb(), shot.GetPixel(20, 20).ToArgb())
     End Sub
 
