@@ -386,9 +386,7 @@ Public Class SpriteWindow
     End Function
 
     Private Sub btnbinary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbinary.Click
-        Dim dummy As String
-        dummy = GenerateBinary()
-        binarytextbox.Text = dummy
+        binarytextbox.Text = GenerateBinary()
     End Sub
 
     Private Sub copybtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copybtn.Click
@@ -402,11 +400,11 @@ Public Class SpriteWindow
 
     Private Sub SaveAs_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveAs.FileOk
         Dim i As Integer
-        Dim someVariableName(8) As String
+        Dim rows(8) As String
         ' One row a line, as the box shows it, whatever line break the box keeps. The last row
         ' keeps its trailing ", 0".
         For i = 1 To 8
-            someVariableName(i) = binarytextbox.Lines(i - 1)
+            rows(i) = binarytextbox.Lines(i - 1)
         Next
         Dim objwriter As StreamWriter
         ' StreamWriter replaces any existing file at that path. The saved flags are set only if
@@ -414,7 +412,7 @@ Public Class SpriteWindow
         Try
             objwriter = New StreamWriter(SaveAs.FileName)
             For i = 1 To 8
-                objwriter.WriteLine(someVariableName(i))
+                objwriter.WriteLine(rows(i))
             Next
             oncesaved = True
             saved = True
