@@ -35,7 +35,7 @@ Public Class SpriteWindow
             If InValidName(SpriteName) = False Then
                 Exit Do
             Else
-                MsgBox("Invalid name entered. Invalid characters are:" + Chr(13) + Chr(10) + ", . / < > ? ; ' : " + Chr(34) + " [ ] \ { } | `", MsgBoxStyle.OKOnly + MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, "Error")
+                MsgBox("Invalid name entered. Invalid characters are:" + vbCrLf + ", . / < > ? ; ' : " + Quotes + " [ ] \ { } | `", MsgBoxStyle.OKOnly + MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, "Error")
             End If
         Loop
         Me.Text = SpriteName
@@ -376,7 +376,7 @@ Public Class SpriteWindow
                     If j = 8 Then
                         result = result + ", 0"
                     Else
-                        result = result + Chr(13) + Chr(10)
+                        result = result + vbCrLf
                     End If
                 End If
             Next
