@@ -20,8 +20,8 @@ Partial Class SpriteWindow
     Friend WithEvents SaveAs As System.Windows.Forms.SaveFileDialog
     Friend WithEvents copybtn As System.Windows.Forms.Button
     Friend WithEvents btnbinary As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents previewlabel As System.Windows.Forms.Label
+    Friend WithEvents btnpreview As System.Windows.Forms.Button
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents border As System.Windows.Forms.Button
@@ -100,7 +100,7 @@ Partial Class SpriteWindow
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(SpriteWindow))
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.previewlabel = New System.Windows.Forms.Label
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.copybtn = New System.Windows.Forms.Button
@@ -176,7 +176,7 @@ Partial Class SpriteWindow
         Me.pic0601 = New System.Windows.Forms.PictureBox
         Me.pic0701 = New System.Windows.Forms.PictureBox
         Me.binarytextbox = New System.Windows.Forms.RichTextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnpreview = New System.Windows.Forms.Button
         Me.SaveAs = New System.Windows.Forms.SaveFileDialog
         Me.Panel2.SuspendLayout()
         Me.Panel1.SuspendLayout()
@@ -187,19 +187,19 @@ Partial Class SpriteWindow
         '
         Me.Panel2.AutoScroll = True
         Me.Panel2.BackColor = System.Drawing.SystemColors.ControlDark
-        Me.Panel2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.Panel1, Me.pic0208, Me.pic0308, Me.pic0408, Me.pic0108, Me.pic0207, Me.pic0307, Me.pic0407, Me.pic0107, Me.pic0206, Me.pic0306, Me.pic0406, Me.pic0106, Me.pic0205, Me.pic0305, Me.pic0405, Me.pic0105, Me.pic0805, Me.pic0505, Me.pic0708, Me.pic0608, Me.pic0808, Me.pic0508, Me.pic0607, Me.pic0707, Me.pic0807, Me.pic0507, Me.pic0606, Me.pic0706, Me.pic0806, Me.pic0506, Me.pic0605, Me.pic0705, Me.pic0204, Me.pic0304, Me.pic0404, Me.pic0104, Me.pic0203, Me.pic0303, Me.pic0403, Me.pic0103, Me.pic0202, Me.pic0302, Me.pic0402, Me.pic0102, Me.pic0201, Me.pic0301, Me.pic0401, Me.pic0101, Me.pic0801, Me.pic0501, Me.pic0704, Me.pic0604, Me.pic0804, Me.pic0504, Me.pic0603, Me.pic0703, Me.pic0803, Me.pic0503, Me.pic0602, Me.pic0702, Me.pic0802, Me.pic0502, Me.pic0601, Me.pic0701, Me.binarytextbox, Me.Button1})
+        Me.Panel2.Controls.AddRange(New System.Windows.Forms.Control() {Me.previewlabel, Me.Panel1, Me.pic0208, Me.pic0308, Me.pic0408, Me.pic0108, Me.pic0207, Me.pic0307, Me.pic0407, Me.pic0107, Me.pic0206, Me.pic0306, Me.pic0406, Me.pic0106, Me.pic0205, Me.pic0305, Me.pic0405, Me.pic0105, Me.pic0805, Me.pic0505, Me.pic0708, Me.pic0608, Me.pic0808, Me.pic0508, Me.pic0607, Me.pic0707, Me.pic0807, Me.pic0507, Me.pic0606, Me.pic0706, Me.pic0806, Me.pic0506, Me.pic0605, Me.pic0705, Me.pic0204, Me.pic0304, Me.pic0404, Me.pic0104, Me.pic0203, Me.pic0303, Me.pic0403, Me.pic0103, Me.pic0202, Me.pic0302, Me.pic0402, Me.pic0102, Me.pic0201, Me.pic0301, Me.pic0401, Me.pic0101, Me.pic0801, Me.pic0501, Me.pic0704, Me.pic0604, Me.pic0804, Me.pic0504, Me.pic0603, Me.pic0703, Me.pic0803, Me.pic0503, Me.pic0602, Me.pic0702, Me.pic0802, Me.pic0502, Me.pic0601, Me.pic0701, Me.binarytextbox, Me.btnpreview})
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(464, 502)
         Me.Panel2.TabIndex = 1
         '
-        'Label1
+        'previewlabel
         '
-        Me.Label1.BackColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(352, 408)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(32, 32)
-        Me.Label1.TabIndex = 67
+        Me.previewlabel.BackColor = System.Drawing.Color.White
+        Me.previewlabel.Location = New System.Drawing.Point(352, 408)
+        Me.previewlabel.Name = "previewlabel"
+        Me.previewlabel.Size = New System.Drawing.Size(32, 32)
+        Me.previewlabel.TabIndex = 67
         '
         'Panel1
         '
@@ -942,14 +942,14 @@ Partial Class SpriteWindow
         Me.binarytextbox.TabIndex = 66
         Me.binarytextbox.Text = ""
         '
-        'Button1
+        'btnpreview
         '
-        Me.Button1.BackColor = System.Drawing.SystemColors.ControlDark
-        Me.Button1.Location = New System.Drawing.Point(328, 456)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(88, 32)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "Preview"
+        Me.btnpreview.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.btnpreview.Location = New System.Drawing.Point(328, 456)
+        Me.btnpreview.Name = "btnpreview"
+        Me.btnpreview.Size = New System.Drawing.Size(88, 32)
+        Me.btnpreview.TabIndex = 6
+        Me.btnpreview.Text = "Preview"
         '
         'SaveAs
         '

@@ -435,12 +435,12 @@ Public Class SpriteWindow
     End Sub
 
     ''' <summary>
-    ''' Draws each black cell of intbinary as a small square in Label1. It shows the grid as it was
-    ''' at the last generation, not as it is now.
+    ''' Draws each black cell of intbinary as a small square in previewlabel. It shows the grid as it
+    ''' was at the last generation, not as it is now.
     ''' </summary>
     Private Sub paintpreview()
         Dim g As Graphics
-        g = Label1.CreateGraphics()
+        g = previewlabel.CreateGraphics()
         g.Clear(Color.White)
         Dim pen As New Pen(Color.Black, 3)
         Dim x, y As Integer
@@ -457,7 +457,7 @@ Public Class SpriteWindow
         g.Dispose()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnpreview.Click
         ' Regenerates the binary so intbinary is current, then invalidates the form so its Paint
         ' handler redraws the preview.
         btnbinary.PerformClick()
